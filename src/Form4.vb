@@ -123,6 +123,10 @@ Partial Public Class Form4
         InitializeComponent()
     End Sub
 
+    Private Sub Form4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If TabSender IsNot Nothing Then MaterialTabControl1.SelectedTab = MaterialTabControl1.TabPages(TabSender)   'Open on the tab asked for
+    End Sub
+
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
